@@ -1,5 +1,3 @@
-Imports Xunit
-
 ' One class, so that no form of these tests is shown while the started program's window is looked for.
 Public Class RandomCyoiceTests
     Implements IDisposable
